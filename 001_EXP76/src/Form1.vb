@@ -11,9 +11,8 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim i As Integer
-        ' Me.Size includes the window borders, so the picture ends partly past the visible area.
         ' The loop never pauses or refreshes.
-        For i = 0 To Me.Size.Width - PictureBox1.Size.Width
+        For i = 0 To Me.ClientSize.Width - PictureBox1.Size.Width
             PictureBox1.Location = New Point(i, 0)
         Next
     End Sub

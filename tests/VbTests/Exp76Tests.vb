@@ -1,0 +1,40 @@
+Public Class Exp76Tests
+    Implements IDisposable
+
+    Private ReadOnly form As New EXP7_6.Form1()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Click(ByVal button As String) As PictureBox
+        DirectCast(form.Controls.Find(button, True)(0), Button).PerformClick()
+        Return DirectCast(form.Controls.Find("PictureBox1", True)(0), PictureBox)
+    End Function
+
+    <Fact>
+    Public Sub Picture1ShowsRocketStretchedAtTheCorner()
+        Dim picture = Click("Button1")
+        Assert.NotNull(picture.Image)
+        Assert.Equal(PictureBoxSizeMode.StretchImage, picture.SizeMode)
+        Assert.Equal(New Rectangle(0, 0, 100, 100), picture.Bounds)
+    End Sub
+
+    <Fact>
+    Public Sub MoveEndsAtTheRightEdgeOfTheClientArea()
+        Click("Button1")
+        Dim picture = Click("Button6")
+        Assert.Equal(0, picture.Top)
+        Assert.Equal(form.ClientSize.Width, picture.Right)
+    End Sub
+
+    <Fact>
+    Public Sub GrowEndsAt200AndShrinkAt10()
+        Assert.Equal(New Size(200, 200), Click("Button5").Size)
+        Assert.Equal(New Size(10, 10), Click("Button4").Size)
+    End Sub
+End Class
