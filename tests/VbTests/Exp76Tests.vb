@@ -1,15 +1,5 @@
 Public Class Exp76Tests
-    Implements IDisposable
-
-    Private ReadOnly form As New EXP7_6.Form1()
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTests(Of EXP7_6.Form1)
 
     Private Function Click(ByVal button As String) As PictureBox
         DirectCast(form.Controls.Find(button, True)(0), Button).PerformClick()
