@@ -12,8 +12,8 @@ Public Class Exp84Tests
 
     ' What a mouse click on a toolbar button raises (Mono's PerformClick raises only the button's Click).
     Private Sub ClickToolbar(ByVal button As String)
-        Dim strip = form.Controls.Find("ToolStrip1", True)(0)
-        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(strip, {New ToolStripItemClickedEventArgs(Item("ToolStrip1", button))})
+        Dim clicked = Item("ToolStrip1", button)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(clicked.Owner, {New ToolStripItemClickedEventArgs(clicked)})
     End Sub
 
     Private Function Shown() As String
