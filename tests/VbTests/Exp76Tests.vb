@@ -15,11 +15,14 @@ Public Class Exp76Tests
     End Sub
 
     <Fact>
-    Public Sub MoveEndsAtTheRightEdgeOfTheClientArea()
-        Click("Button1")
-        Dim picture = Click("Button6")
+    Public Sub MoveShowsEachStepAndEndsAtTheRightEdgeOfTheClientArea()
+        Dim picture = Click("Button1")
+        Dim paintedAt As New List(Of Integer)
+        AddHandler picture.Paint, Sub() paintedAt.Add(picture.Left)
+        Click("Button6")
         Assert.Equal(0, picture.Top)
         Assert.Equal(form.ClientSize.Width, picture.Right)
+        Assert.Equal(Enumerable.Range(0, picture.Left + 1), paintedAt)
     End Sub
 
     <Fact>
