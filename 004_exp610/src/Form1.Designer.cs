@@ -50,13 +50,9 @@ namespace exp6_10
             GroupBox1.Controls.Add(RadioButton3);
             GroupBox1.Controls.Add(RadioButton2);
             GroupBox1.Controls.Add(RadioButton1);
-            global::System.Windows.Forms.GroupBox argControl1 = GroupBox1;
-            System.Drawing.Point argp = new System.Drawing.Point(27, 40);
-            argControl1.Location = argp;
+            GroupBox1.Location = new System.Drawing.Point(27, 40);
             GroupBox1.Name = "GroupBox1";
-            global::System.Windows.Forms.GroupBox argControl2 = GroupBox1;
-            System.Drawing.Size args = new System.Drawing.Size(200, 100);
-            argControl2.Size = args;
+            GroupBox1.Size = new System.Drawing.Size(200, 100);
             GroupBox1.TabIndex = 0;
             GroupBox1.TabStop = false;
             GroupBox1.Text = "液晶螢幕";
@@ -64,13 +60,9 @@ namespace exp6_10
             // RadioButton1
             // 
             RadioButton1.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl3 = RadioButton1;
-            System.Drawing.Point argp1 = new System.Drawing.Point(19, 21);
-            argControl3.Location = argp1;
+            RadioButton1.Location = new System.Drawing.Point(19, 21);
             RadioButton1.Name = "RadioButton1";
-            global::System.Windows.Forms.RadioButton argControl4 = RadioButton1;
-            System.Drawing.Size args1 = new System.Drawing.Size(143, 16);
-            argControl4.Size = args1;
+            RadioButton1.Size = new System.Drawing.Size(143, 16);
             RadioButton1.TabIndex = 0;
             RadioButton1.Text = "18\"TFT LCD：25,000元";
             RadioButton1.UseVisualStyleBackColor = true;
@@ -78,13 +70,9 @@ namespace exp6_10
             // RadioButton2
             // 
             RadioButton2.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl5 = RadioButton2;
-            System.Drawing.Point argp2 = new System.Drawing.Point(19, 45);
-            argControl5.Location = argp2;
+            RadioButton2.Location = new System.Drawing.Point(19, 45);
             RadioButton2.Name = "RadioButton2";
-            global::System.Windows.Forms.RadioButton argControl6 = RadioButton2;
-            System.Drawing.Size args2 = new System.Drawing.Size(143, 16);
-            argControl6.Size = args2;
+            RadioButton2.Size = new System.Drawing.Size(143, 16);
             RadioButton2.TabIndex = 1;
             RadioButton2.TabStop = true;
             RadioButton2.Text = "17\"TFT LCD：15,000元";
@@ -93,13 +81,9 @@ namespace exp6_10
             // RadioButton3
             // 
             RadioButton3.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl7 = RadioButton3;
-            System.Drawing.Point argp3 = new System.Drawing.Point(19, 69);
-            argControl7.Location = argp3;
+            RadioButton3.Location = new System.Drawing.Point(19, 69);
             RadioButton3.Name = "RadioButton3";
-            global::System.Windows.Forms.RadioButton argControl8 = RadioButton3;
-            System.Drawing.Size args3 = new System.Drawing.Size(137, 16);
-            argControl8.Size = args3;
+            RadioButton3.Size = new System.Drawing.Size(137, 16);
             RadioButton3.TabIndex = 2;
             RadioButton3.TabStop = true;
             RadioButton3.Text = "15\"TFT LCD：7,000元";
@@ -110,13 +94,9 @@ namespace exp6_10
             GroupBox2.Controls.Add(CheckBox3);
             GroupBox2.Controls.Add(CheckBox2);
             GroupBox2.Controls.Add(CheckBox1);
-            global::System.Windows.Forms.GroupBox argControl9 = GroupBox2;
-            System.Drawing.Point argp4 = new System.Drawing.Point(276, 40);
-            argControl9.Location = argp4;
+            GroupBox2.Location = new System.Drawing.Point(276, 40);
             GroupBox2.Name = "GroupBox2";
-            global::System.Windows.Forms.GroupBox argControl10 = GroupBox2;
-            System.Drawing.Size args4 = new System.Drawing.Size(200, 100);
-            argControl10.Size = args4;
+            GroupBox2.Size = new System.Drawing.Size(200, 100);
             GroupBox2.TabIndex = 1;
             GroupBox2.TabStop = false;
             GroupBox2.Text = "其他資訊產品";
@@ -124,13 +104,9 @@ namespace exp6_10
             // CheckBox1
             // 
             CheckBox1.AutoSize = true;
-            global::System.Windows.Forms.CheckBox argControl11 = CheckBox1;
-            System.Drawing.Point argp5 = new System.Drawing.Point(16, 22);
-            argControl11.Location = argp5;
+            CheckBox1.Location = new System.Drawing.Point(16, 22);
             CheckBox1.Name = "CheckBox1";
-            global::System.Windows.Forms.CheckBox argControl12 = CheckBox1;
-            System.Drawing.Size args5 = new System.Drawing.Size(171, 16);
-            argControl12.Size = args5;
+            CheckBox1.Size = new System.Drawing.Size(171, 16);
             CheckBox1.TabIndex = 0;
             CheckBox1.Text = "記憶体512MBDDR：9,000元";
             CheckBox1.UseVisualStyleBackColor = true;
@@ -138,13 +114,9 @@ namespace exp6_10
             // CheckBox2
             // 
             CheckBox2.AutoSize = true;
-            global::System.Windows.Forms.CheckBox argControl13 = CheckBox2;
-            System.Drawing.Point argp6 = new System.Drawing.Point(16, 46);
-            argControl13.Location = argp6;
+            CheckBox2.Location = new System.Drawing.Point(16, 46);
             CheckBox2.Name = "CheckBox2";
-            global::System.Windows.Forms.CheckBox argControl14 = CheckBox2;
-            System.Drawing.Size args6 = new System.Drawing.Size(173, 16);
-            argControl14.Size = args6;
+            CheckBox2.Size = new System.Drawing.Size(173, 16);
             CheckBox2.TabIndex = 1;
             CheckBox2.Text = "CD-RW燒錄器W48：5,000元";
             CheckBox2.UseVisualStyleBackColor = true;
@@ -152,13 +124,9 @@ namespace exp6_10
             // CheckBox3
             // 
             CheckBox3.AutoSize = true;
-            global::System.Windows.Forms.CheckBox argControl15 = CheckBox3;
-            System.Drawing.Point argp7 = new System.Drawing.Point(16, 70);
-            argControl15.Location = argp7;
+            CheckBox3.Location = new System.Drawing.Point(16, 70);
             CheckBox3.Name = "CheckBox3";
-            global::System.Windows.Forms.CheckBox argControl16 = CheckBox3;
-            System.Drawing.Size args7 = new System.Drawing.Size(165, 16);
-            argControl16.Size = args7;
+            CheckBox3.Size = new System.Drawing.Size(165, 16);
             CheckBox3.TabIndex = 2;
             CheckBox3.Text = "Seagate硬碟 80GB：4,000元";
             CheckBox3.UseVisualStyleBackColor = true;
@@ -168,13 +136,9 @@ namespace exp6_10
             GroupBox3.Controls.Add(RadioButton4);
             GroupBox3.Controls.Add(RadioButton5);
             GroupBox3.Controls.Add(RadioButton6);
-            global::System.Windows.Forms.GroupBox argControl17 = GroupBox3;
-            System.Drawing.Point argp8 = new System.Drawing.Point(27, 187);
-            argControl17.Location = argp8;
+            GroupBox3.Location = new System.Drawing.Point(27, 187);
             GroupBox3.Name = "GroupBox3";
-            global::System.Windows.Forms.GroupBox argControl18 = GroupBox3;
-            System.Drawing.Size args8 = new System.Drawing.Size(200, 100);
-            argControl18.Size = args8;
+            GroupBox3.Size = new System.Drawing.Size(200, 100);
             GroupBox3.TabIndex = 3;
             GroupBox3.TabStop = false;
             GroupBox3.Text = "印表機";
@@ -182,13 +146,9 @@ namespace exp6_10
             // RadioButton4
             // 
             RadioButton4.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl19 = RadioButton4;
-            System.Drawing.Point argp9 = new System.Drawing.Point(9, 67);
-            argControl19.Location = argp9;
+            RadioButton4.Location = new System.Drawing.Point(9, 67);
             RadioButton4.Name = "RadioButton4";
-            global::System.Windows.Forms.RadioButton argControl20 = RadioButton4;
-            System.Drawing.Size args9 = new System.Drawing.Size(178, 16);
-            argControl20.Size = args9;
+            RadioButton4.Size = new System.Drawing.Size(178, 16);
             RadioButton4.TabIndex = 2;
             RadioButton4.TabStop = true;
             RadioButton4.Text = "HP DJ5550噴墨印表 ：5,000元";
@@ -197,13 +157,9 @@ namespace exp6_10
             // RadioButton5
             // 
             RadioButton5.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl21 = RadioButton5;
-            System.Drawing.Point argp10 = new System.Drawing.Point(9, 45);
-            argControl21.Location = argp10;
+            RadioButton5.Location = new System.Drawing.Point(9, 45);
             RadioButton5.Name = "RadioButton5";
-            global::System.Windows.Forms.RadioButton argControl22 = RadioButton5;
-            System.Drawing.Size args10 = new System.Drawing.Size(186, 16);
-            argControl22.Size = args10;
+            RadioButton5.Size = new System.Drawing.Size(186, 16);
             RadioButton5.TabIndex = 1;
             RadioButton5.TabStop = true;
             RadioButton5.Text = "HP COLOR LJ-2500N：65,000元";
@@ -212,13 +168,9 @@ namespace exp6_10
             // RadioButton6
             // 
             RadioButton6.AutoSize = true;
-            global::System.Windows.Forms.RadioButton argControl23 = RadioButton6;
-            System.Drawing.Point argp11 = new System.Drawing.Point(9, 23);
-            argControl23.Location = argp11;
+            RadioButton6.Location = new System.Drawing.Point(9, 23);
             RadioButton6.Name = "RadioButton6";
-            global::System.Windows.Forms.RadioButton argControl24 = RadioButton6;
-            System.Drawing.Size args11 = new System.Drawing.Size(185, 16);
-            argControl24.Size = args11;
+            RadioButton6.Size = new System.Drawing.Size(185, 16);
             RadioButton6.TabIndex = 0;
             RadioButton6.TabStop = true;
             RadioButton6.Text = "HP COLOR LJ-2500L：45,000元";
@@ -226,26 +178,18 @@ namespace exp6_10
             // 
             // Button1
             // 
-            global::System.Windows.Forms.Button argControl25 = Button1;
-            System.Drawing.Point argp12 = new System.Drawing.Point(313, 220);
-            argControl25.Location = argp12;
+            Button1.Location = new System.Drawing.Point(313, 220);
             Button1.Name = "Button1";
-            global::System.Windows.Forms.Button argControl26 = Button1;
-            System.Drawing.Size args12 = new System.Drawing.Size(75, 23);
-            argControl26.Size = args12;
+            Button1.Size = new System.Drawing.Size(75, 23);
             Button1.TabIndex = 4;
             Button1.Text = "確定購買";
             Button1.UseVisualStyleBackColor = true;
             // 
             // Form1
             // 
-            global::System.Windows.Forms.Form argControl27 = this;
-            System.Drawing.SizeF argf = new System.Drawing.SizeF(6f, 12f);
-            argControl27.AutoScaleDimensions = argf;
+            this.AutoScaleDimensions = new System.Drawing.SizeF(6f, 12f);
             this.AutoScaleMode = global::System.Windows.Forms.AutoScaleMode.Font;
-            global::System.Windows.Forms.Form argControl28 = this;
-            System.Drawing.Size args13 = new System.Drawing.Size(530, 343);
-            argControl28.ClientSize = args13;
+            this.ClientSize = new System.Drawing.Size(530, 343);
             this.Controls.Add(Button1);
             this.Controls.Add(GroupBox3);
             this.Controls.Add(GroupBox2);
