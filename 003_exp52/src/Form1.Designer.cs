@@ -16,13 +16,10 @@ namespace exp5_2
 		private global::System.Windows.Forms.Button _Button5;
 		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button6")]
 		private global::System.Windows.Forms.Button _Button6;
-		private static global::System.Collections.ArrayList __ENCList = new global::System.Collections.ArrayList();
-
 
 		[global::System.Diagnostics.DebuggerNonUserCode()]
 		public Form1()
 		{
-			__ENCList.Add(new global::System.WeakReference(this));
 			InitializeComponent();
 		}
 

@@ -3,12 +3,9 @@ namespace exp6_10
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public class Form1 : global::System.Windows.Forms.Form
     {
-        private static global::System.Collections.ArrayList __ENCList = new global::System.Collections.ArrayList();
-
         [global::System.Diagnostics.DebuggerNonUserCode()]
-        public Form1() : base()
+        public Form1()
         {
-            __ENCList.Add(new global::System.WeakReference(this));
             InitializeComponent();
         }
 

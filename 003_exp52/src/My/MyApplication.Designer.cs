@@ -2,8 +2,6 @@ namespace exp5_2.My {
     [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
     [global::System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0")]
     internal class MyApplication : global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase {
-        private static global::System.Collections.ArrayList __ENCList = new global::System.Collections.ArrayList();
-
         [global::System.Diagnostics.DebuggerHiddenAttribute()]
         [global::System.STAThreadAttribute()]
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
@@ -18,7 +16,6 @@ namespace exp5_2.My {
         [global::System.Diagnostics.DebuggerStepThroughAttribute()]
         public MyApplication() : 
                 base(global::Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows) {
-            __ENCList.Add(new global::System.WeakReference(this));
             this.IsSingleInstance = false;
             this.EnableVisualStyles = true;
             this.SaveMySettingsOnExit = true;

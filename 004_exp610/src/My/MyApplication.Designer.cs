@@ -4,7 +4,6 @@ namespace exp6_10.My
     [System.CodeDom.Compiler.GeneratedCode("MyTemplate", "8.0.0.0")]
     class MyApplication : Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
     {
-        private static System.Collections.ArrayList __ENCList = new System.Collections.ArrayList();
         [System.STAThread()]
         [System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)]
         [System.Diagnostics.DebuggerHidden()]
@@ -23,7 +22,6 @@ namespace exp6_10.My
         [System.Diagnostics.DebuggerStepThrough()]
         public MyApplication() : base(Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
         {
-            __ENCList.Add(new System.WeakReference(this));
             this.IsSingleInstance = false;
             this.EnableVisualStyles = true;
             this.SaveMySettingsOnExit = true;

@@ -7,7 +7,7 @@ namespace exp6_10.My
     {
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
         [global::System.Diagnostics.DebuggerHidden()]
-        public MyComputer() : base()
+        public MyComputer()
         {
         }
     }
