@@ -1,10 +1,3 @@
-using Microsoft.VisualBasic.CompilerServices;
-using Microsoft.VisualBasic;
-using System.ComponentModel;
-using Microsoft.VisualBasic.ApplicationServices;
-using System.Diagnostics;
-using System.Windows.Forms;
-
 namespace exp5_2.My {
 
 [global::Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute()]
@@ -130,7 +123,7 @@ internal sealed class MyProject {
         
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
         public override bool Equals(object o) {
-            return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+            return base.Equals(o);
         }
         
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
@@ -156,7 +149,7 @@ internal sealed class MyProject {
         [global::System.Diagnostics.DebuggerHiddenAttribute()]
         [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
         public override bool Equals(object o) {
-            return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+            return base.Equals(o);
         }
         
         [global::System.Diagnostics.DebuggerHiddenAttribute()]

@@ -5,7 +5,7 @@ namespace exp5_2.My {
     [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
     internal sealed class MySettings : global::System.Configuration.ApplicationSettingsBase {
         private static bool addedHandler;
-        private static object addedHandlerLockObject = global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
         private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
         
         [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
@@ -25,9 +25,7 @@ namespace exp5_2.My {
                 if ((addedHandler == false)) {
                     lock (addedHandlerLockObject) {
                         if ((addedHandler == false)) {
-                            global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler onClosingCallback = new global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler(AutoSaveSettings);
-
-                            global::exp5_2.My.MyProject.Application.Shutdown += onClosingCallback;
+                            global::exp5_2.My.MyProject.Application.Shutdown += AutoSaveSettings;
                             addedHandler = true;
                         }
                     }

@@ -38,7 +38,7 @@ namespace exp6_10.My
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
             public override bool Equals(object o)
             {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [global::System.Diagnostics.DebuggerHidden()]
@@ -142,8 +142,7 @@ namespace exp6_10.My
                     catch (global::System.Reflection.TargetInvocationException ex)
                         when (SetProjectError(ex) && ex.InnerException != null)
                     {
-                        string projectError = global::Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_SeeInnerException", new[] { ex.InnerException.Message });
-                        throw new global::System.InvalidOperationException(projectError, ex.InnerException);
+                        throw new global::System.InvalidOperationException(global::Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_SeeInnerException", new[] { ex.InnerException.Message }), ex.InnerException);
                     }
                     finally
                     {
@@ -170,7 +169,7 @@ namespace exp6_10.My
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
             public override bool Equals(object o)
             {
-                return base.Equals(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(o));
+                return base.Equals(o);
             }
 
             [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
